@@ -1,0 +1,4 @@
+Partial Class frmGarmin
+    Inherits System.Windows.Forms.Form
+
+End Class
