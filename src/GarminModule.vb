@@ -6,6 +6,77 @@ Imports System.Xml
 
 Module GarminModule
 
+    ' Module state shared by the forms and the routines below.
+    Public Test As String
+    Public SearchDir As String
+    Public FileName As String
+    Public ZipFileName As String
+    Public TargetDirectory As String
+    Public ProgramDirectory As String
+    Public Loading As Boolean
+    Public Response As MsgBoxResult
+    ' Alert seconds by road speed (10 to 70): column 2 approach, column 3 over-speed.
+    Public SpeedData(70, 3) As Double
+    Public FileFormat As String
+    Public OrigFileName As String
+    Public NewFileName As String
+    Public Counter As Integer
+    Public OutFile As String
+    Public DistanceUnits As String
+
+    ' The GPX document being built and its current elements.
+    Public objDoc As XmlDocument
+    Public XmlDeclare As XmlDeclaration
+    Public RootElement As XmlElement
+    Public WptElement As XmlElement
+    Public NameElement As XmlElement
+    Public ExElement As XmlElement
+    Public WptExtension As XmlElement
+    Public ProxElement As XmlElement
+    Public Attr As XmlAttribute
+
+    ' The camera row being read and its alert distances in metres.
+    Public SpeedID As String
+    Public CameraID As String
+    Public DataElement As String
+    Public Longitude As String
+    Public Latitude As String
+    Public Camera As String
+    Public ApproachProximity As String
+    Public OverspeedProximity As String
+
+    Public Ignored As Boolean
+    Public CanIgnoreCameraType As Boolean
+    Public CameraAdded As Boolean
+
+    ' RemoveDuplicates holds a whole camera file, header row included, in these arrays.
+    Public DupLon(99999) As String
+    Public DupLat(99999) As String
+    Public DupName(99999) As String
+    Public DupCounter As Integer
+    Public DupCounter2 As Integer
+    Public DupCounter3 As Integer
+    Public DupFound As Boolean
+    Public DuplicateFound As Integer
+    Public MinLon As Double
+    Public MaxLon As Double
+    Public MinLat As Double
+    Public MaxLat As Double
+
+    Public CSVFound As Boolean
+    Public SoundFound As Boolean
+    Public PictureFound As Boolean
+    Public MissingSoundFile As String
+    Public MissingPictureFile As String
+    Public TestSound(1) As String
+    Public TestPicture As String
+
+    ' New Cameras count and its file numbers; 1 and 2 are taken by CreateGPX and RemoveDuplicates.
+    Public NewCamera As Integer
+    Public Const OutputCameraFile As Integer = 3
+    Public Const InputCameraFile As Integer = 4
+    Public Const PreviousCameraFile As Integer = 5
+
     Public Function PrevInstance() As Boolean
         ' The list includes this process, so UBound > 0 means at least one other process of the
         ' same name.
@@ -863,15 +934,10 @@ Proc_Err:
                     'Now Modify the Longitude to see if it falls between 2 markers
                     'Reqires Searching through all rows to see if we have any "duplicates".
                     'Create 2 new variables MinLon and MaxLon which are +/-0.001 from centre point.
-                    If DupLon(DupCounter2) > 0 Then
-                        ' For a positive longitude the window is lon ± 0.001, open at both ends:
-                        ' 1.2500 gives 1.2490 to 1.2510.
-                        MinLon = DupLon(DupCounter2) - 0.001
-                        MaxLon = DupLon(DupCounter2) + 0.001
-                    Else
-                        MinLon = DupLon(DupCounter2) + 0.001
-                        MaxLon = DupLon(DupCounter2) - 0.001
-                    End If
+                    ' On both sides of Greenwich the window is lon ± 0.001, open at both ends:
+                    ' 1.2500 gives 1.2490 to 1.2510, and -0.1234 gives -0.1244 to -0.1224.
+                    MinLon = DupLon(DupCounter2) - 0.001
+                    MaxLon = DupLon(DupCounter2) + 0.001
                     ' Latitude 51.5000 gives 51.4990 to 51.5010. A later row at exactly 51.5010
                     ' does not match.
                     MinLat = DupLat(DupCounter2) - 0.001
@@ -983,9 +1049,10 @@ Proc_Err:
         Dim FileCounter As Integer
         With frmGarmin
             For FileCounter = 0 To .MainCameraBox.Items.Count - 1
-                Test = UCase(My.Settings.WorkingDirectory & "\" & .MainCameraBox.Items(FileCounter))
-                ' The path was uppercased, so the extension test ignores case.
-                If Microsoft.VisualBasic.Right(Test, 4) = ".CSV" Or Microsoft.VisualBasic.Right(Test, 4) = ".GPX" Then
+                Test = My.Settings.WorkingDirectory & "\" & .MainCameraBox.Items(FileCounter)
+                ' The files are looked up under the name as listed; only the extension test ignores
+                ' case.
+                If UCase(Microsoft.VisualBasic.Right(Test, 4)) = ".CSV" Or UCase(Microsoft.VisualBasic.Right(Test, 4)) = ".GPX" Then
                     CSVFound = True
                     TestSound(0) = ChangeExtension(Test, ".wav")
                     TestSound(1) = ChangeExtension(Test, ".mp3")
@@ -1057,13 +1124,8 @@ Proc_Err:
         ' Counts new fixed cameras for the closing message.
         NewCamera = 0
 
-        ' Dir() with no argument continues the most recent pattern search. This loop does not run
-        ' at all when SearchDir is already empty, while the red light pass below always runs once.
-        While SearchDir <> ""
-            UpdateNewCameras("gatso*.csv", "Fixed")
-            Application.DoEvents()
-            SearchDir = Dir()   ' Get next entry. 
-        End While
+        ' One pass for each pattern; each pass goes through every file that matches it.
+        UpdateNewCameras("gatso*.csv", "Fixed")
         UpdateNewCameras("redlight*.csv", "Redlight")
 
         FileSystem.FileClose(OutputCameraFile, InputCameraFile, PreviousCameraFile)
@@ -1079,5 +1141,47 @@ Proc_Err:
         End
 
     End Sub
+
+    ''' <summary>
+    ''' Writes each camera row of the working folder's files matching Pattern that the .prev of the
+    ''' same name lacks (every row, where there is no .prev) to OutputCameraFile, counting it in
+    ''' NewCamera.
+    ''' </summary>
+    Public Sub UpdateNewCameras(ByVal Pattern As String, ByVal CameraKind As String)
+        Dim PreviousCameras As List(Of String)
+
+        frmGarmin.ProcessStatus.Items.Add("Processing - " & CameraKind & " Cameras")
+        frmGarmin.ProcessStatus.Refresh()
+        For Each CameraFile As String In Directory.GetFiles(My.Settings.WorkingDirectory, Pattern)
+            PreviousCameras = ReadCameras(PreviousCameraFile, ChangeExtension(CameraFile, "prev"))
+            For Each CameraRow As String In ReadCameras(InputCameraFile, CameraFile)
+                If Not PreviousCameras.Contains(CameraRow) Then
+                    PrintLine(OutputCameraFile, CameraRow)
+                    NewCamera += 1
+                End If
+            Next
+            Application.DoEvents()
+        Next
+
+    End Sub
+
+    ''' <summary>
+    ''' The camera rows of a camera file as "longitude,latitude,name", read as CreateGPX reads them:
+    ''' the header skipped, the POCKET row ending the file. None when the file does not exist.
+    ''' </summary>
+    Private Function ReadCameras(ByVal FileNumber As Integer, ByVal CameraFile As String) As List(Of String)
+        ReadCameras = New List(Of String)
+        If Not File.Exists(CameraFile) Then Exit Function
+        FileOpen(FileNumber, CameraFile, OpenMode.Input)
+        DataElement = LineInput(FileNumber)
+        Do While Not EOF(FileNumber)
+            Input(FileNumber, Longitude)
+            Input(FileNumber, Latitude)
+            Input(FileNumber, Camera)
+            If InStr(UCase(Camera), "POCKET") > 0 Then Exit Do
+            ReadCameras.Add(Longitude & "," & Latitude & "," & Camera)
+        Loop
+        FileClose(FileNumber)
+    End Function
 
 End Module

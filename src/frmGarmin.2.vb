@@ -171,12 +171,9 @@ LaunchError:
             GroupBox1.Text = ZipFileName
             TargetDirectory = My.Settings.WorkingDirectory
 
-            Dim app As Shell32.Shell
-            ' CLSID of the Windows Shell.Application object. Its CopyHere lets a zip be opened as
-            ' a folder and unpacked without a zip library.
-            Dim clsid As New System.Guid("13709620-C279-11CE-A49E-444553540000")
-
-            app = DirectCast(Activator.CreateInstance(Type.GetTypeFromCLSID(clsid)), Shell32.Shell)
+            ' The shell's CopyHere lets a zip be opened as a folder and unpacked, as in
+            ' MenuUnZip_Click.
+            Dim app As New Shell32.Shell
 
             ' Copies every item inside the zip into the working directory.
             app.NameSpace("" & TargetDirectory).CopyHere(app.NameSpace("" & ZipFileName).Items())
