@@ -945,7 +945,7 @@ Proc_Err:
 
                     DupFound = False
                     ' Each row is compared only with the rows after it.
-                    For DupCounter3 = DupCounter2 + 1 To DupCounter
+                    For DupCounter3 = DupCounter2 + 1 To DupCounter - 1
                         If DupLon(DupCounter3) > MinLon And DupLon(DupCounter3) < MaxLon _
                         And (DupLat(DupCounter3) > MinLat And DupLat(DupCounter3) < MaxLat) Then
                             'This will check if Longitude within 0.002 of another and if the Latitude also matches

@@ -20,8 +20,10 @@ Friend Module TestHelpers
         File.WriteAllLines(FilePath, {"Longitude,Latitude,Name"}.Concat(Rows).Concat({"0.0000,0.0000,""POCKETGPSWORLD.COM"""}))
     End Sub
 
-    ''' <summary>Saves the working folder and shows frmGarmin, as the program starts it.</summary>
+    ''' <summary>Saves the default settings with the working folder and shows frmGarmin, as the
+    ''' program starts it.</summary>
     Friend Function StartForm(ByVal Folder As String) As frmGarmin
+        MySettings.Default.Reset()
         MySettings.Default.WorkingDirectory = Folder
         MySettings.Default.Save()
         StartForm = MyProject.Forms.frmGarmin
@@ -29,8 +31,12 @@ Friend Module TestHelpers
         Application.DoEvents()
     End Function
 
-    ''' <summary>Closes the window without its FormClosing handler, which ends the process.</summary>
+    ''' <summary>
+    ''' Closes the window without its FormClosing handler, which ends the process, and clears the
+    ''' speed that CreateGPX keeps from file to file, as a new start of the program does.
+    ''' </summary>
     Friend Sub DisposeForms()
+        GarminModule.SpeedID = Nothing
         MyProject.Forms.frmGarmin = Nothing
         MyProject.Forms.frmCalculate = Nothing
     End Sub
