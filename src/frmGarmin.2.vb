@@ -15,8 +15,19 @@ Partial Public Class frmGarmin
         ' Reset puts every setting back to its default. The status text then reads DefaultsLoaded
         ' from those restored values.
         My.Settings.Reset()
+        ShowSettings()
         StatusDefaults.Text = My.Settings.DefaultsLoaded & " Settings Loaded"
 
+    End Sub
+
+    ''' <summary>
+    ''' Shows the settings just reread in the boxes and ticks bound to them, which Mono's bindings do
+    ''' not do by themselves.
+    ''' </summary>
+    Private Sub ShowSettings()
+        For Each SettingBinding As Binding In Me.BindingContext(My.Settings).Bindings
+            SettingBinding.ReadValue()
+        Next
     End Sub
 
     Private Sub DistanceCheckerToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DistanceCheckerToolStripMenuItem.Click

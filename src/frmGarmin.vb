@@ -188,6 +188,7 @@ Err_Handler:
     Private Sub LoadDefaults_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuLoadSettings.Click
         ' Reload discards unsaved in-memory changes and rereads the last saved values.
         My.Settings.Reload()
+        ShowSettings()
     End Sub
 
 End Class

@@ -1,3 +1,4 @@
+Imports System.Diagnostics
 Imports GarminApplication.My
 
 ''' <summary>
@@ -63,6 +64,32 @@ Public Class StartTests
             Assert.True(MySettings.Default.PerformedUpgrade)
             Assert.Equal("User Settings Loaded", Form.StatusDefaults.Text)
         End Using
+    End Sub
+
+    <Fact>
+    Public Sub ASecondCopyEndsAtOnceUnlessStartedForDevelopment()
+        Dim Copies As New List(Of Process)
+        ' Started as the README says: through a copy of Mono named after the program.
+        Dim Runtime = Path.Combine(Folder, "GarminApplication")
+        File.Copy("/usr/bin/mono-sgen", Runtime)
+        Process.Start("chmod", "+x """ & Runtime & """").WaitForExit()
+        Dim StartCopy = Function(Arguments As String)
+                            Dim Info As New ProcessStartInfo(Runtime, """" & Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "GarminApplication.exe") & """ " & Arguments) With {.UseShellExecute = False}
+                            ' Its own settings: the first copy waits on "Working Folder Not Found".
+                            Info.EnvironmentVariables("HOME") = Folder
+                            Copies.Add(Process.Start(Info))
+                            Return Copies.Last()
+                        End Function
+        Try
+            StartCopy("")
+            Threading.Thread.Sleep(3000)
+            Assert.True(StartCopy("").WaitForExit(20000))
+            Assert.False(StartCopy("Development").WaitForExit(5000))
+        Finally
+            For Each Copy In Copies
+                If Not Copy.HasExited Then Copy.Kill()
+            Next
+        End Try
     End Sub
 
     <Fact>
