@@ -6,13 +6,7 @@ Imports GarminApplication.My
 ''' through the real window.
 ''' </summary>
 Public Class OptionsTests
-    Implements IDisposable
-
-    Private ReadOnly Folder As String = NewWorkingFolder()
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        DisposeForms()
-    End Sub
+    Inherits WindowTest
 
     <Fact>
     Public Sub ExtractDefaultImagesAndAudioGiveEachCameraFileAPictureAndASound()

@@ -6,13 +6,7 @@ Imports GarminApplication.My
 ''' RenameFiles.
 ''' </summary>
 Public Class ProcessTests
-    Implements IDisposable
-
-    Private ReadOnly Folder As String = NewWorkingFolder()
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        DisposeForms()
-    End Sub
+    Inherits WindowTest
 
     ''' <summary>Each waypoint of a GPX as "lon lat name proximity".</summary>
     Private Function Waypoints(ByVal GpxName As String) As String()

@@ -5,13 +5,7 @@ Imports GarminApplication.My
 ''' The start (frmGarmin_Load and what it runs), the Distance Checker and New Cameras.
 ''' </summary>
 Public Class StartTests
-    Implements IDisposable
-
-    Private ReadOnly Folder As String = NewWorkingFolder()
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        DisposeForms()
-    End Sub
+    Inherits WindowTest
 
     <Fact>
     Public Sub StartListsTheFolderAndFindsEachCameraFilesSoundAndPicture()

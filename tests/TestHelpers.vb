@@ -31,16 +31,6 @@ Friend Module TestHelpers
         Application.DoEvents()
     End Function
 
-    ''' <summary>
-    ''' Closes the window without its FormClosing handler, which ends the process, and clears the
-    ''' speed that CreateGPX keeps from file to file, as a new start of the program does.
-    ''' </summary>
-    Friend Sub DisposeForms()
-        GarminModule.SpeedID = Nothing
-        MyProject.Forms.frmGarmin = Nothing
-        MyProject.Forms.frmCalculate = Nothing
-    End Sub
-
     Friend Function Items(ByVal Box As ListBox) As String()
         Return Box.Items.Cast(Of Object).Select(Function(Item) CStr(Item)).ToArray()
     End Function
@@ -83,3 +73,20 @@ Friend Module TestHelpers
     End Class
 
 End Module
+
+''' <summary>A test of the window on a working folder of its own.</summary>
+Public MustInherit Class WindowTest
+    Implements IDisposable
+
+    Protected ReadOnly Folder As String = NewWorkingFolder()
+
+    ''' <summary>
+    ''' Closes the window without its FormClosing handler, which ends the process, and clears the
+    ''' speed that CreateGPX keeps from file to file, as a new start of the program does.
+    ''' </summary>
+    Public Sub Dispose() Implements IDisposable.Dispose
+        GarminModule.SpeedID = Nothing
+        MyProject.Forms.frmGarmin = Nothing
+        MyProject.Forms.frmCalculate = Nothing
+    End Sub
+End Class
