@@ -128,24 +128,14 @@ Public Class OptionsTests
         End Using
     End Sub
 
-    ''' <summary>A program that writes what it is handed to viewed.txt in the working folder.</summary>
-    Private Function Recorder() As String
-        Recorder = Path.Combine(Folder, "recorder.sh")
-        File.WriteAllText(Recorder, "#!/bin/sh" & vbLf & "echo ""$@"" > """ & Path.Combine(Folder, "viewed.txt") & """" & vbLf)
-        Diagnostics.Process.Start("chmod", "+x """ & Recorder & """").WaitForExit()
-    End Function
-
-    Private Function Viewed() As String
-        For Wait = 1 To 50
-            If File.Exists(Path.Combine(Folder, "viewed.txt")) Then Exit For
-            Threading.Thread.Sleep(100)
-        Next
-        Return File.ReadAllText(Path.Combine(Folder, "viewed.txt"))
-    End Function
-
     <Fact>
     Public Sub HelpHandsThePageToTheHelpViewerOrSaysItIsMissing()
-        Environment.SetEnvironmentVariable("MONO_HELP_VIEWER", Recorder())
+        ' The help viewer here writes what it is handed to viewed.txt.
+        Dim Viewer = Path.Combine(Folder, "viewer.sh")
+        Dim Viewed = Path.Combine(Folder, "viewed.txt")
+        File.WriteAllText(Viewer, "#!/bin/sh" & vbLf & "echo ""$@"" > """ & Viewed & """" & vbLf)
+        Diagnostics.Process.Start("chmod", "+x """ & Viewer & """").WaitForExit()
+        Environment.SetEnvironmentVariable("MONO_HELP_VIEWER", Viewer)
 
         Using Answers As New ModalAnswer(DialogResult.OK)
             Dim Form = StartForm(Folder)
@@ -155,7 +145,11 @@ Public Class OptionsTests
 
             GarminModule.ProgramDirectory = AppDomain.CurrentDomain.BaseDirectory & "/"
             Form.MenuHelp.PerformClick()
-            Assert.Contains("CSV Converter.htm", Viewed())
+            For Wait = 1 To 50
+                If File.Exists(Viewed) Then Exit For
+                Threading.Thread.Sleep(100)
+            Next
+            Assert.Contains("CSV Converter.htm", File.ReadAllText(Viewed))
         End Using
     End Sub
 

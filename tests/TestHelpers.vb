@@ -52,9 +52,8 @@ Friend Module TestHelpers
         Public OnShown As Action(Of Form)
         Private WithEvents Ticker As New Timer With {.Interval = 50}
 
-        Public Sub New(ByVal Answer As DialogResult, Optional ByVal OnShown As Action(Of Form) = Nothing)
+        Public Sub New(ByVal Answer As DialogResult)
             Me.Answer = Answer
-            Me.OnShown = OnShown
             Ticker.Start()
         End Sub
 
