@@ -71,6 +71,9 @@ Public Class OptionsTests
 
             Form.MenuLoadSettings.PerformClick()
             Assert.Equal("12", Form.txtGatsoApp201.Text)
+            Assert.Equal("5", Form.txtGatsoOver20.Text)
+            Assert.Equal("30", Form.txtRedlightDefault1.Text)
+            Assert.True(Form.chkSpecs.Checked)
 
             Form.chkGatso.Checked = False
             Form.MenuResetDefaults.PerformClick()

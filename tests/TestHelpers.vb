@@ -20,10 +20,15 @@ Friend Module TestHelpers
         File.WriteAllLines(FilePath, {"Longitude,Latitude,Name"}.Concat(Rows).Concat({"0.0000,0.0000,""POCKETGPSWORLD.COM"""}))
     End Sub
 
-    ''' <summary>Saves the default settings with the working folder and shows frmGarmin, as the
+    ''' <summary>Starts from no saved settings, saves the working folder and shows frmGarmin, as the
     ''' program starts it.</summary>
     Friend Function StartForm(ByVal Folder As String) As frmGarmin
-        MySettings.Default.Reset()
+        ' Mono keeps user.config in <local data>/<company>/<assembly>_<evidence>/.
+        Dim LocalData = Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData)
+        For Each Saved In Directory.GetDirectories(LocalData).SelectMany(Function(Company) Directory.GetDirectories(Company, "GarminApplication.Tests_*"))
+            Directory.Delete(Saved, True)
+        Next
+        MySettings.Default.Reload()
         MySettings.Default.WorkingDirectory = Folder
         MySettings.Default.Save()
         StartForm = MyProject.Forms.frmGarmin

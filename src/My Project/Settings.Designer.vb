@@ -13,6 +13,13 @@ Namespace My
             End Get
         End Property
 
+        ' Mono saves a setting still at its DefaultSettingValue as empty, so each is set again first.
+        Private Sub MySettings_SettingsSaving(ByVal sender As Object, ByVal e As Global.System.ComponentModel.CancelEventArgs) Handles MyBase.SettingsSaving
+            For Each Setting As Global.System.Configuration.SettingsPropertyValue In Me.PropertyValues
+                Setting.PropertyValue = Setting.PropertyValue
+            Next
+        End Sub
+
         <Global.System.Configuration.UserScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("")> _
         Public Property WorkingDirectory() As String
             Get
