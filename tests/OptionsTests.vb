@@ -132,13 +132,23 @@ Public Class OptionsTests
     End Sub
 
     <Fact>
+    Public Sub DownloadHandsTheCameraPageToTheBrowser()
+        Dim Opened = Path.Combine(Folder, "opened.txt")
+        Environment.SetEnvironmentVariable("BROWSER", RecordingScript(Opened))
+
+        Using Answers As New ModalAnswer(DialogResult.OK)
+            Dim Form = StartForm(Folder)
+            Form.MenuWebsite.PerformClick()
+
+            Assert.Equal("http://www.pocketgpsworld.com/modules.php?name=Cameras&referer=SideBar", Recorded(Opened).Trim())
+            Assert.Empty(Answers.Shown)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub HelpHandsThePageToTheHelpViewerOrSaysItIsMissing()
-        ' The help viewer here writes what it is handed to viewed.txt.
-        Dim Viewer = Path.Combine(Folder, "viewer.sh")
         Dim Viewed = Path.Combine(Folder, "viewed.txt")
-        File.WriteAllText(Viewer, "#!/bin/sh" & vbLf & "echo ""$@"" > """ & Viewed & """" & vbLf)
-        Diagnostics.Process.Start("chmod", "+x """ & Viewer & """").WaitForExit()
-        Environment.SetEnvironmentVariable("MONO_HELP_VIEWER", Viewer)
+        Environment.SetEnvironmentVariable("MONO_HELP_VIEWER", RecordingScript(Viewed))
 
         Using Answers As New ModalAnswer(DialogResult.OK)
             Dim Form = StartForm(Folder)
@@ -148,11 +158,7 @@ Public Class OptionsTests
 
             GarminModule.ProgramDirectory = AppDomain.CurrentDomain.BaseDirectory & "/"
             Form.MenuHelp.PerformClick()
-            For Wait = 1 To 50
-                If File.Exists(Viewed) Then Exit For
-                Threading.Thread.Sleep(100)
-            Next
-            Assert.Contains("CSV Converter.htm", File.ReadAllText(Viewed))
+            Assert.Contains("CSV Converter.htm", Recorded(Viewed))
         End Using
     End Sub
 

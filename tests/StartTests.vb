@@ -62,16 +62,16 @@ Public Class StartTests
 
     <Fact>
     Public Sub ASecondCopyEndsAtOnceUnlessStartedForDevelopment()
-        Dim Copies As New List(Of Process)
+        Dim Copies As New List(Of Diagnostics.Process)
         ' Started as the README says: through a copy of Mono named after the program.
         Dim Runtime = Path.Combine(Folder, "GarminApplication")
         File.Copy("/usr/bin/mono-sgen", Runtime)
-        Process.Start("chmod", "+x """ & Runtime & """").WaitForExit()
+        Diagnostics.Process.Start("chmod", "+x """ & Runtime & """").WaitForExit()
         Dim StartCopy = Function(Arguments As String)
                             Dim Info As New ProcessStartInfo(Runtime, """" & Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "GarminApplication.exe") & """ " & Arguments) With {.UseShellExecute = False}
                             ' Its own settings: the first copy waits on "Working Folder Not Found".
                             Info.EnvironmentVariables("HOME") = Folder
-                            Copies.Add(Process.Start(Info))
+                            Copies.Add(Diagnostics.Process.Start(Info))
                             Return Copies.Last()
                         End Function
         Try

@@ -36,6 +36,23 @@ Friend Module TestHelpers
         Application.DoEvents()
     End Function
 
+    ''' <summary>A script, standing for a program that the window starts, that writes what it is
+    ''' handed to Record.</summary>
+    Friend Function RecordingScript(ByVal Record As String) As String
+        RecordingScript = Record & ".sh"
+        File.WriteAllText(RecordingScript, "#!/bin/sh" & vbLf & "echo ""$@"" > """ & Record & ".part"" && mv """ & Record & ".part"" """ & Record & """" & vbLf)
+        Diagnostics.Process.Start("chmod", "+x """ & RecordingScript & """").WaitForExit()
+    End Function
+
+    ''' <summary>What the script wrote to Record, waiting up to five seconds for it.</summary>
+    Friend Function Recorded(ByVal Record As String) As String
+        For Wait = 1 To 50
+            If File.Exists(Record) Then Exit For
+            Threading.Thread.Sleep(100)
+        Next
+        Return File.ReadAllText(Record)
+    End Function
+
     Friend Function Items(ByVal Box As ListBox) As String()
         Return Box.Items.Cast(Of Object).Select(Function(Item) CStr(Item)).ToArray()
     End Function
