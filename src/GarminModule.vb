@@ -317,7 +317,7 @@ Proc_Err:
         Application.DoEvents()
 
         StrFileName = My.Settings.WorkingDirectory & "\"
-        FileFormat = "\pocketgps_uk" & "*" & MyExtension
+        FileFormat = "\pocketgps_uk_" & "*" & MyExtension
         OrigFileName = Dir(StrFileName & FileFormat)
 
         Do While OrigFileName <> ""
@@ -391,7 +391,7 @@ Proc_Err:
             If InStr(UCase(Test), "SPECS") > 0 And frmGarmin.chkSpecs.Checked = True Then
                 frmGarmin.ProgressBar1.Maximum = frmGarmin.ProgressBar1.Maximum + File.ReadAllLines(StrFileName & Test).Length - 2
             End If
-            If InStr(UCase(Test), "MOBILE") > 0 And frmGarmin.chkMobile.Checked = True Then
+            If InStr(UCase(Test), "MOBILE") > 0 And InStr(UCase(Test), "PMOBILE") = 0 And frmGarmin.chkMobile.Checked = True Then
                 frmGarmin.ProgressBar1.Maximum = frmGarmin.ProgressBar1.Maximum + File.ReadAllLines(StrFileName & Test).Length - 2
             End If
             If InStr(UCase(Test), "PMOBILE") > 0 And frmGarmin.chkPMobile.Checked = True Then
@@ -677,7 +677,7 @@ Proc_Err:
                                 Test = Val(frmGarmin.txtMobileVarDefault1.Text)
                                 ProcessCameraData("PMOBILE Var", CInt(Test), frmGarmin.ProcessStatus, Val(frmGarmin.txtMobileAppVar1.Text), Val(frmGarmin.txtMobileOverVar.Text))
                             Else
-                                Test = Microsoft.VisualBasic.Right(Camera, 2)
+                                Test = Val(Microsoft.VisualBasic.Right(Camera, 2))
                                 If Test = Val(frmGarmin.lblMobile20.Text) Then
                                     ProcessCameraData("PMOBILE 20", CInt(Test), frmGarmin.ProcessStatus, Val(frmGarmin.txtMobileApp201.Text), Val(frmGarmin.txtMobileOver20.Text))
                                 End If

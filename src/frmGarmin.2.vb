@@ -76,8 +76,7 @@ Partial Public Class frmGarmin
 
     Private Sub MenuHelp_Click(ByVal sender As Object, ByVal e As EventArgs) Handles MenuHelp.Click
 
-        ' Any failure while locating or opening help jumps to LaunchError. That handler ends the
-        ' whole application with End, not just this handler.
+        ' Any failure while locating or opening help jumps to LaunchError, which reports it.
         On Error GoTo LaunchError
         If File.Exists(ProgramDirectory & "CSV Converter.htm") Then
             Help.ShowHelp(Me, ProgramDirectory & "CSV Converter.htm")
@@ -88,7 +87,6 @@ Partial Public Class frmGarmin
 
 LaunchError:
         MsgBox("Launch Help File Error " & Err.Description & " " & Err.Number, MsgBoxStyle.Critical, "Help File Error")
-        End
 
     End Sub
 

@@ -71,7 +71,6 @@ Err_Handler:
         Exit Sub
 Err_Handler:
         MsgBox("Link Module Error " & Err.Description & " " & Err.Number, MsgBoxStyle.Critical, "PGPSW Link Error")
-        End
     End Sub
     Private Sub MenuUnZip_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuUnZipAll.Click, MenuUnZipImage.Click, MenuUnZipCamera.Click, MenuUnZipAudio.Click
         On Error GoTo Err_Handler
@@ -156,7 +155,7 @@ Err_Handler:
         Loop
         CreateGPX()
         MatchFiles()
-        Cursor.Current = Cursors.No
+        Cursor.Current = Cursors.Default
         ' Item 0 is skipped. Process is re-enabled only if another CSV entry is still listed.
         For i = 1 To MainCameraBox.Items.Count - 1
             Test = UCase(MainCameraBox.Items(i))
@@ -182,6 +181,9 @@ Err_Handler:
         Exit Sub
 Err_Handler:
         MsgBox("Processing Error " & Err.Description & " " & Err.Number, MsgBoxStyle.Critical, "Processing")
+        Cursor.Current = Cursors.Default
+        MenuStrip1.Enabled = True
+        MenuProcess.Enabled = True
         Me.Enabled = True
     End Sub
 

@@ -142,6 +142,17 @@ Public Class OptionsTests
 
             Assert.Equal("http://www.pocketgpsworld.com/modules.php?name=Cameras&referer=SideBar", Recorded(Opened).Trim())
             Assert.Empty(Answers.Shown)
+
+            ' With nothing to open the page, the error is reported and the window stays.
+            Dim SearchPath = Environment.GetEnvironmentVariable("PATH")
+            Environment.SetEnvironmentVariable("PATH", Folder)
+            Try
+                Form.MenuWebsite.PerformClick()
+            Finally
+                Environment.SetEnvironmentVariable("PATH", SearchPath)
+            End Try
+            Assert.StartsWith("PGPSW Link Error: Link Module Error", Assert.Single(Answers.Shown))
+            Assert.True(Form.Visible)
         End Using
     End Sub
 

@@ -103,6 +103,17 @@ Public Class StartTests
         Checker.txtSpeed2.Text = "30"
         Checker.btnCalculate2.PerformClick()
         Assert.Equal("10", Checker.lblSeconds2.Text)
+
+        ' A box that holds no number is reported, and the last answer stays.
+        Using Answers As New ModalAnswer(DialogResult.OK)
+            Checker.txtSpeed.Text = ""
+            Checker.btnCalculate.PerformClick()
+            Checker.txtSpeed2.Text = "abc"
+            Checker.btnCalculate2.PerformClick()
+            Assert.Equal(2, Answers.Shown.Where(Function(Message) Message.StartsWith("Distance Checker: Calculate Error")).Count())
+        End Using
+        Assert.Equal("134", Checker.lblMetres.Text)
+        Assert.Equal("10", Checker.lblSeconds2.Text)
     End Sub
 
     <Fact>
