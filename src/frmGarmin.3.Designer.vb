@@ -1,4 +1,0 @@
-Partial Class frmGarmin
-    Inherits System.Windows.Forms.Form
-
-End Class
