@@ -777,12 +777,12 @@ Proc_Err:
     End Sub
 
     ''' <summary>
-    ''' DefaultNotification is the road speed in mph. The seconds arrive as Integer, so Val results
-    ''' from the text boxes are rounded to whole seconds on the way in.
+    ''' RoadSpeed is in mph. The seconds arrive as Integer, so Val results from the text
+    ''' boxes are rounded to whole seconds on the way in.
     ''' </summary>
-    Public Sub ProcessCameraData(ByVal CameraProcess As String, ByVal DefaultNotification As Integer, MyListBox As ListBox, ByVal ApproachSpeedValue As Integer, ByVal OverSpeedValue As Integer)
-        Dim Metres As Integer
-        Metres = 1609
+    Public Sub ProcessCameraData(ByVal CameraProcess As String, ByVal RoadSpeed As Integer, MyListBox As ListBox, ByVal ApproachSeconds As Integer, ByVal OverSpeedSeconds As Integer)
+        Dim MetresPerMile As Integer
+        MetresPerMile = 1609
 
 
         ' The group label records the last kind logged, so a run of rows of one kind adds a single
@@ -801,14 +801,14 @@ Proc_Err:
 
         ' A seconds value of 0 skips the assignment, so the caller's "0" stays and no waypoint of
         ' that kind is written.
-        If ApproachSpeedValue > 0 Then
+        If ApproachSeconds > 0 Then
             ' Distance in metres = mph × 1609 / 3600 × seconds, which is the ground covered at
             ' that speed in that time. At 30 mph for 10 s: 30 × 1609 / 3600 = 13.408 m/s, × 10 =
             ' 134.08, and Int gives 134.
-            ApproachProximity = Int(DefaultNotification * Metres / 3600 * ApproachSpeedValue)
+            ApproachProximity = Int(RoadSpeed * MetresPerMile / 3600 * ApproachSeconds)
         End If
-        If OverSpeedValue > 0 Then
-            OverspeedProximity = Int(DefaultNotification * Metres / 3600 * OverSpeedValue)
+        If OverSpeedSeconds > 0 Then
+            OverspeedProximity = Int(RoadSpeed * MetresPerMile / 3600 * OverSpeedSeconds)
         End If
 
     End Sub
