@@ -125,12 +125,12 @@ Proc_Err:
     End Sub
 
     Public Sub ListMyDir(ByVal Directory As String, ByVal Filetype As String, ByVal MyListBox As ListBox, ByVal ClearBox As Boolean)
-        Dim Director1 As DirectoryInfo
+        Dim FolderInfo As DirectoryInfo
         Dim FileList() As FileInfo
         Dim fInfo As FileInfo
 
-        Director1 = New DirectoryInfo(Directory)
-        FileList = Director1.GetFiles(Filetype)
+        FolderInfo = New DirectoryInfo(Directory)
+        FileList = FolderInfo.GetFiles(Filetype)
 
         If ClearBox Then MyListBox.Items.Clear()
         For Each fInfo In FileList
@@ -313,7 +313,7 @@ Proc_Err:
     Public Sub RenameFiles(ByVal MyExtension As String)
         On Error GoTo Proc_Err
         Dim StrFileName As String
-        Dim zCounter As Integer
+        Dim Speed As Integer
         Application.DoEvents()
 
         StrFileName = My.Settings.WorkingDirectory & "\"
@@ -324,9 +324,9 @@ Proc_Err:
             If UCase(Left(OrigFileName, 13)) = "POCKETGPS_UK_" Then
                 ' The first of 20, 30 … 70 found anywhere in the name wins, tested in that order.
                 ' If none is found, Counter ends at 70 and the Replace below changes nothing.
-                For zCounter = 20 To 70 Step 10
-                    Test = InStr(OrigFileName, zCounter)
-                    Counter = zCounter
+                For Speed = 20 To 70 Step 10
+                    Test = InStr(OrigFileName, Speed)
+                    Counter = Speed
                     If Test > 0 Then Exit For
                 Next
 
@@ -818,7 +818,7 @@ Proc_Err:
     ''' extension holding the distance. Each call adds one to TotalGPXWritten, so a camera with both
     ''' alerts counts twice.
     ''' </summary>
-    Public Sub AddProximityWarning(ByVal Proximity As String, ByVal MarkerA As String, ByVal MarkerB As String)
+    Public Sub AddProximityWarning(ByVal Proximity As String, ByVal OldMarker As String, ByVal NewMarker As String)
         ' Text + 1 is numeric addition because the label holds a number. ClearScreen sets it to 0.
         frmGarmin.TotalGPXWritten.Text = frmGarmin.TotalGPXWritten.Text + 1 'Update the Graphics Display
 
@@ -844,7 +844,7 @@ Proc_Err:
         ' Camera is rewritten in place and read again by the next call for the same row. Because
         ' the "@0" rewrite runs first, a variable camera "X@0" is named "X#70" on its approach
         ' waypoint.
-        Camera = Replace(Camera, MarkerA, MarkerB)
+        Camera = Replace(Camera, OldMarker, NewMarker)
         NameElement = objDoc.CreateElement("name")
         NameElement.InnerText = Camera
         WptElement.AppendChild(NameElement)

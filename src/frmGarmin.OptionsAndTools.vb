@@ -90,7 +90,7 @@ LaunchError:
 
     End Sub
 
-    Private Sub UserSpeed(ByVal CopyThisBox As String, ByVal UpdateBox1 As TextBox, ByVal UpdateBox2 As TextBox, ByVal UpdateBox3 As TextBox, ByVal UpdateBox4 As TextBox, ByVal UpdateBox5 As TextBox, ByVal UpdateBox6 As TextBox, ByVal UpdateBox7 As TextBox)
+    Private Sub UserSpeed(ByVal CopyThisText As String, ByVal UpdateBox1 As TextBox, ByVal UpdateBox2 As TextBox, ByVal UpdateBox3 As TextBox, ByVal UpdateBox4 As TextBox, ByVal UpdateBox5 As TextBox, ByVal UpdateBox6 As TextBox, ByVal UpdateBox7 As TextBox)
         ' Index 0 to 6 gives seven slots, matching the seven box parameters.
         Dim ThisBox(6) As TextBox
         Dim Fields As Integer
@@ -104,7 +104,7 @@ LaunchError:
         ThisBox(6) = UpdateBox7
 
         For Fields = 0 To 6
-            ThisBox(Fields).Text = CopyThisBox
+            ThisBox(Fields).Text = CopyThisText
         Next Fields
 
     End Sub
