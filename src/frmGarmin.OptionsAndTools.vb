@@ -12,9 +12,11 @@ Partial Public Class frmGarmin
 
     Private Sub ResetDefaults_Click(ByVal sender As Object, ByVal e As EventArgs) Handles MenuResetDefaults.Click
 
-        ' Reset puts every setting back to its default. The status text then reads DefaultsLoaded
-        ' from those restored values.
+        ' Reset puts every setting back to its default but the working folder, which is kept. The
+        ' status text then reads DefaultsLoaded from those restored values.
+        Dim KeptDirectory As String = My.Settings.WorkingDirectory
         My.Settings.Reset()
+        My.Settings.WorkingDirectory = KeptDirectory
         ShowSettings()
         StatusDefaults.Text = My.Settings.DefaultsLoaded & " Settings Loaded"
 

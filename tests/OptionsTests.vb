@@ -80,6 +80,7 @@ Public Class OptionsTests
             Assert.Equal("10", Form.txtGatsoApp201.Text)
             Assert.True(Form.chkGatso.Checked)
             Assert.Equal("Default Settings Loaded", Form.StatusDefaults.Text)
+            Assert.Equal(Folder, MySettings.Default.WorkingDirectory)
         End Using
     End Sub
 
